@@ -95,10 +95,10 @@ Public Class Form1
     Private Sub Chart1_MouseDown(sender As Object, e As MouseEventArgs) Handles Chart1.MouseDown
 
         'sleection de points courbe A
-        selectedDataPointA = Nothing
-        ' -1 marks "no point selected" for channel A until a data point is hit.
-        positionA = -1
         If e.Button = MouseButtons.Left Then
+            selectedDataPointA = Nothing
+            ' -1 marks "no point selected" for channel A until a data point is hit.
+            positionA = -1
             Dim Resultats As DataVisualization.Charting.HitTestResult
             Resultats = Chart1.HitTest(e.X, e.Y)
 
@@ -118,9 +118,9 @@ Public Class Form1
         End If
 
         'sleection de points courbe B
-        selectedDataPointB = Nothing
-        positionB = -1
         If e.Button = MouseButtons.Left Then
+            selectedDataPointB = Nothing
+            positionB = -1
             Dim Resultats As DataVisualization.Charting.HitTestResult
             Resultats = Chart1.HitTest(e.X, e.Y)
 
