@@ -150,17 +150,17 @@ Public Class Series
 
     ''' <summary>A line joining the points in order, a marker on each, and the values shown as labels.</summary>
     Friend Sub Paint(g As Graphics, area As ChartArea, lineColor As Color, font As Font)
+        Dim centres(Points.Count - 1) As PointF
+        For i As Integer = 0 To Points.Count - 1
+            centres(i) = Centre(area, i)
+        Next
         If Points.Count > 1 Then
-            Dim centres(Points.Count - 1) As PointF
-            For i As Integer = 0 To Points.Count - 1
-                centres(i) = Centre(area, i)
-            Next
             Using line As New Pen(lineColor, BorderWidth)
                 g.DrawLines(line, centres)
             End Using
         End If
         For i As Integer = 0 To Points.Count - 1
-            Dim c As PointF = Centre(area, i)
+            Dim c As PointF = centres(i)
             Dim box As New RectangleF(c.X - MarkerSize / 2.0F, c.Y - MarkerSize / 2.0F, MarkerSize, MarkerSize)
             If MarkerStyle = MarkerStyle.Circle Then
                 Using fill As New SolidBrush(MarkerColor), border As New Pen(MarkerBorderColor, MarkerBorderWidth)
@@ -210,9 +210,11 @@ Public Class Legend
     Friend Sub Paint(g As Graphics, chart As Chart)
         Const swatch As Integer = 24, gap As Integer = 12
         Dim font As Font = chart.Font
+        Dim entries(chart.Series.Count - 1) As Single
         Dim width As Single = gap
-        For Each s As Series In chart.Series
-            width += swatch + 4 + g.MeasureString(s.Name, font).Width + gap
+        For i As Integer = 0 To chart.Series.Count - 1
+            entries(i) = swatch + 4 + g.MeasureString(chart.Series(i).Name, font).Width + gap
+            width += entries(i)
         Next
         Dim box As New RectangleF((chart.Width - width) / 2, chart.Height - font.Height - 14, width, font.Height + 8)
         Using back As New SolidBrush(BackColor), text As New SolidBrush(ForeColor)
@@ -223,7 +225,7 @@ Public Class Legend
                     g.DrawLine(line, x, box.Top + box.Height / 2, x + swatch, box.Top + box.Height / 2)
                 End Using
                 g.DrawString(chart.Series(i).Name, font, text, x + swatch + 4, box.Top + 4)
-                x += swatch + 4 + g.MeasureString(chart.Series(i).Name, font).Width + gap
+                x += entries(i)
             Next
         End Using
     End Sub
