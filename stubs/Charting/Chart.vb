@@ -35,6 +35,7 @@ Public Class Chart
             Dim index As Integer = Series(s).MarkerIndexAt(ChartAreas(0), x, y)
             If index >= 0 Then
                 result.ChartElementType = ChartElementType.DataPoint
+                result.Series = Series(s)
                 result.Object = Series(s).Points(index)
                 result.PointIndex = index
                 Exit For
@@ -84,6 +85,7 @@ End Class
 Public Class HitTestResult
     Public Property ChartElementType As ChartElementType
     Public Property [Object] As Object
+    Public Property Series As Series
     Public Property PointIndex As Integer = -1
 End Class
 
