@@ -104,7 +104,7 @@ Public Class Form1
 
             If Resultats Is Nothing Then Exit Sub
 
-            If Resultats.ChartElementType = DataVisualization.Charting.ChartElementType.DataPoint Then
+            If Resultats.ChartElementType = DataVisualization.Charting.ChartElementType.DataPoint AndAlso Resultats.Series Is Chart1.Series(0) Then
                 selectedDataPointA = Resultats.Object
                 selectedDataPointA.IsValueShownAsLabel = True
                 ' PointIndex is the point's index within its series. It is used as the index into
@@ -126,7 +126,7 @@ Public Class Form1
 
             If Resultats Is Nothing Then Exit Sub
 
-            If Resultats.ChartElementType = DataVisualization.Charting.ChartElementType.DataPoint Then
+            If Resultats.ChartElementType = DataVisualization.Charting.ChartElementType.DataPoint AndAlso Resultats.Series Is Chart1.Series(1) Then
                 selectedDataPointB = Resultats.Object
                 selectedDataPointB.IsValueShownAsLabel = True
                 positionB = Resultats.PointIndex
@@ -139,13 +139,11 @@ Public Class Form1
     Private Sub Chart1_MouseMove(sender As Object, e As MouseEventArgs) Handles Chart1.MouseMove
 
         'deplacement de points pour la courbe A
-        If selectedDataPointA Is Nothing Then
-            ' Returning here also skips the channel B block below, so the B drag code only runs
-            ' while selectedDataPointA is set.
+        If selectedDataPointA Is Nothing AndAlso selectedDataPointB Is Nothing Then
             Return
         End If
 
-        If e.Button = MouseButtons.Left Then
+        If selectedDataPointA IsNot Nothing AndAlso e.Button = MouseButtons.Left Then
             Label11.Text = "A"
             Dim chartArea1 As DataVisualization.Charting.ChartArea = Chart1.ChartAreas(0)
             Dim newX As Double = chartArea1.AxisX.PixelPositionToValue(e.X)
@@ -198,10 +196,10 @@ Public Class Form1
     Private Sub Chart1_MouseUp(sender As Object, e As MouseEventArgs) Handles Chart1.MouseUp
 
         'arret de deplacement de points A
-        If selectedDataPointA Is Nothing Then
+        If selectedDataPointA Is Nothing AndAlso selectedDataPointB Is Nothing Then
             Return
         End If
-        If e.Button = MouseButtons.Right Then
+        If selectedDataPointA IsNot Nothing AndAlso e.Button = MouseButtons.Right Then
             selectedDataPointA.IsValueShownAsLabel = False
             selectedPointFA = New PointF(selectedDataPointA.XValue, selectedDataPointA.YValues(0))
             ' positionA must still be the index from MouseDown here. A value of -1 would make the

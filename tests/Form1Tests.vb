@@ -34,19 +34,19 @@ Public Class Form1Tests
         Return (value - toValue(0)) / (toValue(1000) - toValue(0)) * 1000
     End Function
 
-    Private Shared Sub PressAndDrag(chart As Chart, row As Integer, target As Point)
-        Dim point As DataPoint = chart.Series(0).Points(row)
+    Private Shared Sub PressAndDrag(chart As Chart, row As Integer, target As Point, Optional series As Integer = 0)
+        Dim point As DataPoint = chart.Series(series).Points(row)
         Raise(chart, "OnMouseDown", MouseButtons.Left, PixelOf(chart, point.XValue, point.YValues(0)))
         Raise(chart, "OnMouseMove", MouseButtons.Left, target)
     End Sub
 
-    ''' <summary>Drags a point of Canal A to target, releases it and right-clicks there.</summary>
-    Private Shared Function DropAt(chart As Chart, row As Integer, target As Point) As DataPoint
-        PressAndDrag(chart, row, target)
+    ''' <summary>Drags a point of a series (Canal A by default) to target, releases it and right-clicks there.</summary>
+    Private Shared Function DropAt(chart As Chart, row As Integer, target As Point, Optional series As Integer = 0) As DataPoint
+        PressAndDrag(chart, row, target, series)
         Raise(chart, "OnMouseUp", MouseButtons.Left, target)
         Raise(chart, "OnMouseDown", MouseButtons.Right, target)
         Raise(chart, "OnMouseUp", MouseButtons.Right, target)
-        Return chart.Series(0).Points(row)
+        Return chart.Series(series).Points(row)
     End Function
 
     <Fact>
@@ -87,8 +87,8 @@ Public Class Form1Tests
         Dim y As Double = Math.Round(chart.ChartAreas(0).AxisY.PixelPositionToValue(target.Y))
         Dim point As DataPoint = chart.Series(0).Points(2)
         Assert.Equal({x, y}, {point.XValue, point.YValues(0)})
-        Assert.Equal(New PointF(x, y), Find(Of ListBox)("ListBoxB").Items(2))
-        Assert.Equal("B", Find(Of Label)("Label11").Text)
+        Assert.Equal(New PointF(13, 1300), Find(Of ListBox)("ListBoxB").Items(2))
+        Assert.Equal("A", Find(Of Label)("Label11").Text)
         Assert.Equal("2", Find(Of TextBox)("txtIndexA").Text)
 
         Raise(chart, "OnMouseMove", MouseButtons.Left, PixelOf(chart, 30, 5000))
@@ -98,12 +98,19 @@ Public Class Form1Tests
     End Sub
 
     <Fact>
-    Public Sub RightClickDropsThePointIntoListA()
+    Public Sub RightClickDropsThePointIntoTheListOfItsChannel()
         Dim chart As Chart = Start()
         Dim point As DataPoint = DropAt(chart, 2, PixelOf(chart, 12, 1850))
         Assert.False(point.IsValueShownAsLabel)
-        Assert.Equal(New PointF(point.XValue, point.YValues(0)), Find(Of ListBox)("ListBoxA").Items(2))
-        Assert.Equal("Canal A", Find(Of Label)("Label11").Text)
+        Dim dropped As New PointF(point.XValue, point.YValues(0))
+        Assert.Equal(dropped, Find(Of ListBox)("ListBoxA").Items(2))
+
+        Dim pointB As DataPoint = DropAt(chart, 2, PixelOf(chart, 13, 2000), 1)
+        Assert.False(pointB.IsValueShownAsLabel)
+        Assert.InRange(pointB.YValues(0), 1950, 2050)
+        Assert.Equal(New PointF(pointB.XValue, pointB.YValues(0)), Find(Of ListBox)("ListBoxB").Items(2))
+        Assert.Equal(dropped, Find(Of ListBox)("ListBoxA").Items(2))
+        Assert.Equal(dropped, New PointF(point.XValue, point.YValues(0)))
     End Sub
 
     <Fact>
