@@ -221,7 +221,7 @@ Public Class Form1
             ResumeLiaison()
             selectedDataPointB = Nothing
             Chart1.Invalidate()
-            Label11.Text = Chart1.Series(0).Name
+            Label11.Text = Chart1.Series(1).Name
         End If
     End Sub
 
