@@ -239,7 +239,7 @@ Public Class Form1
     ''' <summary>
     ''' The timer reads this text as the row index, so it must stay the plain Position number.
     ''' </summary>
-    Private Sub BindingSource1_PositionChanged(sender As Object, e As EventArgs) Handles BindingSourceA.PositionChanged
+    Private Sub BindingSourceA_PositionChanged(sender As Object, e As EventArgs) Handles BindingSourceA.PositionChanged
         txtIndexA.Text = BindingSourceA.Position.ToString
     End Sub
 
