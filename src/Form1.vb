@@ -19,7 +19,6 @@ Public Class Form1
     End Sub
 
     Private Sub GetData()
-        Dim generator As New Random
         '===================================================================================== TRACAGE COURBE A
         'Points A
         pointsA.Add(New PointF(ParaH1_CA.Text, txt_valeur1CA.Text))
@@ -91,7 +90,6 @@ Public Class Form1
     'selection de courbe A Ou B
     Dim selectedDataPointA As New DataVisualization.Charting.DataPoint
     Dim selectedDataPointB As New DataVisualization.Charting.DataPoint
-    Dim position As Integer = 0
     Private Sub Chart1_MouseDown(sender As Object, e As MouseEventArgs) Handles Chart1.MouseDown
 
         'sleection de points courbe A
