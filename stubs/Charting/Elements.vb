@@ -159,21 +159,19 @@ Public Class Series
                 g.DrawLines(line, centres)
             End Using
         End If
-        For i As Integer = 0 To Points.Count - 1
-            Dim c As PointF = centres(i)
-            Dim box As New RectangleF(c.X - MarkerSize / 2.0F, c.Y - MarkerSize / 2.0F, MarkerSize, MarkerSize)
-            If MarkerStyle = MarkerStyle.Circle Then
-                Using fill As New SolidBrush(MarkerColor), border As New Pen(MarkerBorderColor, MarkerBorderWidth)
+        Using fill As New SolidBrush(MarkerColor), border As New Pen(MarkerBorderColor, MarkerBorderWidth), text As New SolidBrush(LabelForeColor)
+            For i As Integer = 0 To Points.Count - 1
+                Dim c As PointF = centres(i)
+                Dim box As New RectangleF(c.X - MarkerSize / 2.0F, c.Y - MarkerSize / 2.0F, MarkerSize, MarkerSize)
+                If MarkerStyle = MarkerStyle.Circle Then
                     g.FillEllipse(fill, box)
                     g.DrawEllipse(border, box)
-                End Using
-            End If
-            If Points(i).IsValueShownAsLabel Then
-                Using text As New SolidBrush(LabelForeColor)
+                End If
+                If Points(i).IsValueShownAsLabel Then
                     g.DrawString(Points(i).YValues(0).ToString(), font, text, box.Right, box.Top - font.Height)
-                End Using
-            End If
-        Next
+                End If
+            Next
+        End Using
     End Sub
 End Class
 
